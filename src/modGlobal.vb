@@ -47,4 +47,36 @@ Public Module modGlobal
         Next 'oCulture
         Return sLanguage
     End Function
+
+    ''' <summary>
+    ''' Sets Culture from My.Settings.Culture and makes it the interface language; "AutoSelect"
+    ''' keeps the language of the system.
+    ''' </summary>
+    Public Sub SetCulture()
+        If My.Settings.Culture = "AutoSelect" Then
+            Culture = Globalization.CultureInfo.InstalledUICulture.TwoLetterISOLanguageName
+        Else
+            Culture = My.Settings.Culture
+            My.Application.ChangeUICulture(Culture)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads the update information from My.Settings.UpdateUrl, its first line the newest version,
+    ''' its second the additional languages, and offers the update when that version is newer than
+    ''' this program. Returns False when nothing is offered, else what the dialog returns.
+    ''' </summary>
+    Public Function CheckForUpdate() As Boolean
+        Dim arrInfo() As String
+        Try
+            Using oClient As New Net.WebClient
+                arrInfo = Split(Replace(oClient.DownloadString(My.Settings.UpdateUrl), vbCr, "") & vbLf, vbLf)
+            End Using
+            If New Version(VersionNo(arrInfo(0))) <= New Version(VersionNo(Nothing)) Then Return False
+        Catch
+            'Update-Information nicht lesbar: ohne Angebot weiter
+            Return False
+        End Try
+        Return frmUpdate.AutoUpdate(VersionNo(arrInfo(0)), arrInfo(1))
+    End Function
 End Module

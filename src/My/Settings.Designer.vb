@@ -585,6 +585,20 @@ Namespace My
                 Me("TrayPreview") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SettingsManageabilityAttribute(Global.System.Configuration.SettingsManageability.Roaming),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8000/update.txt"),  _
+         Global.System.Configuration.SettingsProviderAttribute(GetType(PortableSettingsProvider))>  _
+        Public Property UpdateUrl() As String
+            Get
+                Return CType(Me("UpdateUrl"),String)
+            End Get
+            Set
+                Me("UpdateUrl") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
