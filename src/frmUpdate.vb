@@ -78,7 +78,7 @@ Public NotInheritable Class frmUpdate
     End Function
 
     Private Sub lvwLanguages_ItemChecked(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckedEventArgs) Handles lvwLanguages.ItemChecked
-        Dim sWasChanged As Boolean
+        Dim bWasChanged As Boolean
         Dim sSelection As String = cboLanguage.Text
 
         'Liste zurücksetzen
@@ -93,9 +93,9 @@ Public NotInheritable Class frmUpdate
                     'Sprache der Liste zufügen
                     cboLanguage.Items.Add(oItem.Text)
                     ' The first checked language replaces the previous selection.
-                    If Not sWasChanged Then sSelection = oItem.Text
+                    If Not bWasChanged Then sSelection = oItem.Text
                     'hat sich was verändert?
-                    sWasChanged = True
+                    bWasChanged = True
                 End If
             Next 'oItem
         Catch
